@@ -4,11 +4,6 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Public Class Form2
 	Inherits System.Windows.Forms.Form
-	''' <summary>
-	''' Compared against KeyAscii in every KeyPress handler below; changing it changes which key
-	''' accepts a field and moves to the next one.
-	''' </summary>
-	Public Const LOCALE_IMEASURE As Integer = &HD
 	
 	
 	Private t As Object

@@ -3,11 +3,6 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Public Class Form2
 	Inherits System.Windows.Forms.Form
-	''' <summary>
-	''' This is used only as a key code: the KeyPress handlers compare KeyAscii with it, so 13
-	''' (Enter) reaches this case.
-	''' </summary>
-	Public Const LOCALE_IMEASURE As Integer = &HD
 	
 	
 	''' <summary>

@@ -66,5 +66,7 @@ Partial Class Form2
     Public WithEvents Image1 As System.Windows.Forms.PictureBox
     Public WithEvents STA70 As System.Windows.Forms.Label
     Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents statu58 As New System.Windows.Forms.Label
+    Public WithEvents status57 As New System.Windows.Forms.Label
 #End Region
 End Class

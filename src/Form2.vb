@@ -94,8 +94,6 @@ Partial Public Class Form2
     '--------------------------------------------------------------------------------------------------------
 
     Public sFilename As String
-    Public fCastIng As Boolean
-    Public portu As Boolean
     Private fEdit As Boolean
     'Variables de las Llamadas de la Ecuacion
 
@@ -236,6 +234,35 @@ Partial Public Class Form2
             End If
         End If
         MyBase.Dispose(Disposing)
+    End Sub
+
+    ''' <summary>
+    ''' Sets the Tag of the input boxes back to 0, so that the box clicked next can mark itself with
+    ''' 1 for the help and result sheets.
+    ''' </summary>
+    Public Sub texttag()
+        Dim box As System.Windows.Forms.TextBox
+        For Each box In New System.Windows.Forms.TextBox() {Text1, Text2, Text3, Text4, Text5, Text6, Text7, Text8, Text9, Text10, Text11, Text12, Text13, Text14, Text15, Text16, Text17, Text18, Text19, Text21}
+            box.Tag = 0
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Puts that rectangle of the screen on the clipboard as an image.
+    ''' </summary>
+    Public Sub CaptureRectangle(ByVal X As Integer, ByVal Y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer)
+        Dim imagen As New System.Drawing.Bitmap(nWidth, nHeight)
+        Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(imagen)
+            g.CopyFromScreen(X, Y, 0, 0, imagen.Size)
+        End Using
+        My.Computer.Clipboard.SetImage(imagen)
+    End Sub
+
+    ''' <summary>
+    ''' Opens sFile with the shell, as if it were opened from the desktop.
+    ''' </summary>
+    Public Sub RunShellExecute(ByVal sTopic As String, ByVal sFile As Object, ByVal sParams As Object, ByVal sDirectory As Object, ByVal nShowCmd As Integer)
+        ShellExecute(GetDesktopWindow(), sTopic, sFile, sParams, sDirectory, nShowCmd)
     End Sub
 
 #Disable Warning BC42105 ' Value returned by function is never used

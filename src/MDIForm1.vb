@@ -45,13 +45,13 @@ Handler:
 
         If ToolStripMenuItem1.Checked = True Then
             Buffer = "."
-            RetVal = SetLocaleInfo(LOCALE_USER_DEFAULT, LOCALE_SDECIMAL, Buffer)
+            RetVal = Form2.SetLocaleInfo(Form2.LOCALE_USER_DEFAULT, Form2.LOCALE_SDECIMAL, Buffer)
         ElseIf ToolStripMenuItem2.Checked = True Then
             Buffer = ","
-            RetVal = SetLocaleInfo(LOCALE_USER_DEFAULT, LOCALE_SDECIMAL, Buffer)
+            RetVal = Form2.SetLocaleInfo(Form2.LOCALE_USER_DEFAULT, Form2.LOCALE_SDECIMAL, Buffer)
         ElseIf mnuEsp.Checked = True Then
             Buffer = ","
-            RetVal = SetLocaleInfo(LOCALE_USER_DEFAULT, LOCALE_SDECIMAL, Buffer)
+            RetVal = Form2.SetLocaleInfo(Form2.LOCALE_USER_DEFAULT, Form2.LOCALE_SDECIMAL, Buffer)
         End If
 
 
@@ -71,13 +71,13 @@ Handler:
 
         If ToolStripMenuItem1.Checked = True Then
             Buffer = "."
-            RetVal = SetLocaleInfo(LOCALE_USER_DEFAULT, LOCALE_SDECIMAL, Buffer)
+            RetVal = Form2.SetLocaleInfo(Form2.LOCALE_USER_DEFAULT, Form2.LOCALE_SDECIMAL, Buffer)
         ElseIf ToolStripMenuItem2.Checked = True Then
             Buffer = ","
-            RetVal = SetLocaleInfo(LOCALE_USER_DEFAULT, LOCALE_SDECIMAL, Buffer)
+            RetVal = Form2.SetLocaleInfo(Form2.LOCALE_USER_DEFAULT, Form2.LOCALE_SDECIMAL, Buffer)
         ElseIf mnuEsp.Checked = True Then
             Buffer = ","
-            RetVal = SetLocaleInfo(LOCALE_USER_DEFAULT, LOCALE_SDECIMAL, Buffer)
+            RetVal = Form2.SetLocaleInfo(Form2.LOCALE_USER_DEFAULT, Form2.LOCALE_SDECIMAL, Buffer)
         End If
 
         If ToolStripMenuItem1.Checked = True Then
@@ -112,13 +112,13 @@ Handler:
 
         If ToolStripMenuItem1.Checked = True Then
             Buffer = "."
-            RetVal = SetLocaleInfo(LOCALE_USER_DEFAULT, LOCALE_SDECIMAL, Buffer)
+            RetVal = Form2.SetLocaleInfo(Form2.LOCALE_USER_DEFAULT, Form2.LOCALE_SDECIMAL, Buffer)
         ElseIf ToolStripMenuItem2.Checked = True Then
             Buffer = ","
-            RetVal = SetLocaleInfo(LOCALE_USER_DEFAULT, LOCALE_SDECIMAL, Buffer)
+            RetVal = Form2.SetLocaleInfo(Form2.LOCALE_USER_DEFAULT, Form2.LOCALE_SDECIMAL, Buffer)
         ElseIf mnuEsp.Checked = True Then
             Buffer = ","
-            RetVal = SetLocaleInfo(LOCALE_USER_DEFAULT, LOCALE_SDECIMAL, Buffer)
+            RetVal = Form2.SetLocaleInfo(Form2.LOCALE_USER_DEFAULT, Form2.LOCALE_SDECIMAL, Buffer)
         End If
 
         If ToolStripMenuItem1.Checked = True Then

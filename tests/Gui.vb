@@ -1,0 +1,77 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs a test on a thread of its own, as the program's Main does, so that each test gets new
+''' default instances of the forms; answers the MsgBox that the test expects.
+''' </summary>
+Friend Module Gui
+    Public ReadOnly Property Forms As WindowsApplication1.My.MyProject.MyForms
+        Get
+            Return WindowsApplication1.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Starts the program as its Main does and runs the test body.</summary>
+    Public Sub Run(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    fCastIng = False : portu = False
+                                    Forms.MDIForm1.Show()
+                                    body()
+                                Catch ex As Exception
+                                    failure = ex
+                                Finally
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        f.Dispose()
+                                    Next
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Raises a control's event as Windows Forms does, e.g. Raise(box, "KeyPress", args).</summary>
+    Public Sub Raise(ByVal target As Control, ByVal eventName As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, New Type() {args.GetType()}, Nothing).Invoke(target, New Object() {args})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Types a key into a box: its KeyPress handlers run, and the key lands unless handled.</summary>
+    Public Sub Press(ByVal box As TextBoxBase, ByVal key As Char)
+        Dim args As New KeyPressEventArgs(key)
+        Raise(box, "KeyPress", args)
+        If Not args.Handled AndAlso AscW(args.KeyChar) >= 32 Then box.SelectedText = args.KeyChar
+    End Sub
+
+    Public Sub Click(ByVal target As Control)
+        Raise(target, "Click", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next message boxes with the given buttons, in order; their texts are gathered
+    ''' in Messages.
+    ''' </summary>
+    Public Messages As New List(Of String)
+    Private answers As New Queue(Of DialogResult)
+    Private WithEvents answerer As System.Windows.Forms.Timer
+
+    Public Sub Answer(ByVal ParamArray results() As DialogResult)
+        Messages.Clear()
+        answers = New Queue(Of DialogResult)(results)
+        answerer = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+    End Sub
+
+    Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso answers.Count > 0 Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                f.DialogResult = answers.Dequeue()
+            End If
+        Next
+        If answers.Count = 0 Then answerer.Enabled = False
+    End Sub
+End Module
