@@ -130,11 +130,7 @@ Partial Public Class Form2
         SSPanel1.Text = ""
     End Sub
 
-    ''' <summary>
-    ''' There is no Handles clause, so this runs only if attached with AddHandler. The same holds
-    ''' for the other handlers below that lack one.
-    ''' </summary>
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
         Preg()
     End Sub
@@ -143,7 +139,7 @@ Partial Public Class Form2
     ''' fCastIng is tested first, so English wins if both flags are True. Spanish shows only when
     ''' both are False.
     ''' </summary>
-    Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
 
         status1.Visible = True
         If fCastIng = True Then
@@ -223,7 +219,7 @@ Partial Public Class Form2
     ''' Switches the interface to Portuguese. The flags must be set first, because every If chain
     ''' below reads them.
     ''' </summary>
-    Private Sub PictureBox4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub PictureBox4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PictureBox4.Click
 
 
         fCastIng = False
@@ -301,7 +297,7 @@ Partial Public Class Form2
     ''' Switches the interface to Spanish. It follows the same steps as the Portuguese handler, with
     ''' flags set before any text.
     ''' </summary>
-    Private Sub PictureBox3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub PictureBox3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PictureBox3.Click
 
         fCastIng = False
         portu = False
@@ -369,7 +365,7 @@ Partial Public Class Form2
     ''' Switches the interface to English. Label6, Label11 and status1 are set at the end without a
     ''' flag test.
     ''' </summary>
-    Private Sub PictureBox2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub PictureBox2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PictureBox2.Click
 
         fCastIng = True
         portu = False
@@ -431,7 +427,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Clicking the label moves keyboard focus to Text1.
     ''' </summary>
-    Private Sub Label26_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Label26_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label26.Click
 
         Text1.Focus()
 
@@ -454,7 +450,7 @@ Partial Public Class Form2
     ''' timer and enables the next, so only one runs at a time. Each frame lasts that timer's
     ''' Interval.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
 
         PictureBox8.Visible = True
         PictureBox9.Visible = False
@@ -472,7 +468,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Frame 2: PictureBox9 on, with PictureBox13 shown.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer2.Tick
         PictureBox8.Visible = False
         PictureBox9.Visible = True
         PictureBox10.Visible = False
@@ -488,7 +484,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Frame 3: PictureBox10 on. PictureBox12 and PictureBox13 swap.
     ''' </summary>
-    Private Sub Timer3_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer3.Tick
         PictureBox8.Visible = False
         PictureBox9.Visible = False
         PictureBox10.Visible = True
@@ -504,7 +500,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Frame 4 hands back to Timer1, which restarts the cycle.
     ''' </summary>
-    Private Sub Timer4_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer4_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer4.Tick
         PictureBox8.Visible = False
         PictureBox9.Visible = False
         PictureBox10.Visible = False
@@ -517,7 +513,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub Button2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Button2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button2.Click
 
         Me.CaptureRectangle((MDIForm1.Left + 5), (MDIForm1.Top + 28), 680, 480)
         ' DoEvents lets pending window messages run before the clipboard is read.
@@ -525,10 +521,10 @@ Partial Public Class Form2
 
         With My.Computer.Clipboard
             ' If the clipboard holds no image, only the error box is shown and no file is written.
-            If .ContainsImage = True Then
+            If .ContainsData(FORMATO_IMAGEN) = True Then
                 ' Save with a path and no format takes the format from the image itself, not from
                 ' the .bmp extension. Any existing file is overwritten.
-                .GetImage.Save("c:\CCT.bmp")
+                .GetData(FORMATO_IMAGEN).Save("c:\CCT.bmp")
                 ' If both flags are True, the file is saved but no message is shown.
                 If fCastIng = False And portu = False Then
                     MsgBox("Ok .. imagen guardada en c:\CCT.bmp", vbInformation)
@@ -547,7 +543,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Same hint as Button1_MouseMove. Only the Portuguese spelling of Imagem differs.
     ''' </summary>
-    Private Sub Button2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button2.MouseMove
 
         status1.Visible = True
         If fCastIng = True Then
@@ -560,7 +556,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub Label31_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Label31_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label31.Click
 
         Dim link As String = "http://www.circuit-studio.example"
         RunShellExecute("open", link, 0, 0, 1)

@@ -445,6 +445,7 @@ L0:
 		fCastIng = False
 		portu = False
         PictureBox6.Visible = True
+        Timer1.Enabled = True
     End Sub
 	Private Sub Form2_MinimumSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MinimumSizeChanged
 

@@ -248,6 +248,12 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
+    ''' Mono's clipboard carries no picture under the Bitmap format, so the capture goes under the
+    ''' name of its type, which it carries whole.
+    ''' </summary>
+    Const FORMATO_IMAGEN As String = "System.Drawing.Bitmap"
+
+    ''' <summary>
     ''' Puts that rectangle of the screen on the clipboard as an image.
     ''' </summary>
     Public Sub CaptureRectangle(ByVal X As Integer, ByVal Y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer)
@@ -255,7 +261,7 @@ Partial Public Class Form2
         Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(imagen)
             g.CopyFromScreen(X, Y, 0, 0, imagen.Size)
         End Using
-        My.Computer.Clipboard.SetImage(imagen)
+        My.Computer.Clipboard.SetData(FORMATO_IMAGEN, imagen)
     End Sub
 
     ''' <summary>
