@@ -215,14 +215,20 @@ L0:
         l = l & Text17.Text & vbCrLf
         l = l & Text18.Text & vbCrLf
         l = l & Text19.Text & vbCrLf
-        l = l & Text20.Text & vbCrLf
         l = l & Text21.Text & vbCrLf
+        l = l & res.Text & vbCrLf
         l = l & statu25.Text & vbCrLf
         l = l & statu22.Text & vbCrLf
         l = l & VRes.Text & vbCrLf
         l = l & ER.Text & vbCrLf
-        l = l & res.Text & vbCrLf
         l = l & Label24.Text & vbCrLf
+        l = l & statu32.Text & vbCrLf
+        l = l & statu33.Text & vbCrLf
+        l = l & statu61.Text & vbCrLf
+        l = l & statu62.Text & vbCrLf
+        l = l & Label24.Text & vbCrLf
+        l = l & Text20.Text & vbCrLf
+        l = l & Text20.Text & vbCrLf
         l = l & statu30.Text & vbCrLf
 
         Return l

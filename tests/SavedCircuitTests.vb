@@ -1,0 +1,44 @@
+Imports System.IO
+
+Public Class SavedCircuitTests
+    Private Shared Function Fields(ByVal f As Form2) As String()
+        Return (From c In New Control() {f.Text1, f.Text2, f.Text3, f.Text4, f.Voltaje, f.Text5, f.Text6, f.Text7, f.Text8, f.Text9, f.Text10, f.Text11, f.Text12, f.Text13, f.Text14, f.Text15, f.Text16, f.Text17, f.Text18, f.Text19, f.Text21, f.res, f.statu25, f.statu22, f.VRes, f.ER, f.Label24, f.statu32, f.statu33, f.statu61, f.statu62} Select c.Text).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ASavedDesignOpensIntoTheSameBoxesOfAnotherForm2()
+        Dim archivo = Path.GetTempFileName()
+        Gui.Run(Sub()
+                    Dim f = Forms.Form2
+                    Do While f.Text15.Text = ""
+                        Gui.Press(f.ActiveControl, ChrW(13))
+                    Loop
+                    f.NombreArchivo = archivo
+                    f.Guardar()
+
+                    Dim other As New Form2
+                    other.NombreArchivo = archivo
+                    other.modificado = True
+                    other.Abrir()
+                    Assert.Equal(Fields(f), Fields(other))
+                    Assert.Equal("1375", other.Text15.Text)
+                    Assert.False(other.modificado)
+
+                    ' Abrir closed the file, so the same form can write it again.
+                    other.Text1.Text = "7"
+                    other.Guardar()
+                    Assert.Equal("7", File.ReadAllLines(archivo)(0))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpeningAMissingFileLeavesTheBoxesAsTheyWere()
+        Gui.Run(Sub()
+                    Dim f = Forms.Form2
+                    Dim before = Fields(f)
+                    f.NombreArchivo = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+                    f.Abrir()
+                    Assert.Equal(before, Fields(f))
+                End Sub)
+    End Sub
+End Class
