@@ -234,7 +234,6 @@ Partial Class Form2
         '
         Me.Picture11.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.Picture11.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Picture11.Enabled = False
         Me.Picture11.ForeColor = System.Drawing.SystemColors.WindowText
         Me.Picture11.Image = CType(resources.GetObject("Picture11.Image"), System.Drawing.Image)
         Me.Picture11.Location = New System.Drawing.Point(576, 4)

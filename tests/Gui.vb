@@ -3,7 +3,8 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs a test on a thread of its own, as the program's Main does, so that each test gets new
-''' default instances of the forms; answers the MsgBox that the test expects.
+''' default instances of the forms; answers the MsgBox that the test expects and fails the test on
+''' any other.
 ''' </summary>
 Friend Module Gui
     Public ReadOnly Property Forms As WindowsApplication1.My.MyProject.MyForms
@@ -18,11 +19,15 @@ Friend Module Gui
         Dim t As New Thread(Sub()
                                 Try
                                     fCastIng = False : portu = False
+                                    answers.Clear() : unexpected.Clear()
+                                    answerer = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
                                     Forms.MDIForm1.Show()
                                     body()
+                                    If unexpected.Count > 0 Then Throw New Exception("Unexpected message: " & String.Join(" | ", unexpected))
                                 Catch ex As Exception
                                     failure = ex
                                 Finally
+                                    answerer.Dispose()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                         f.Dispose()
                                     Next
@@ -36,7 +41,7 @@ Friend Module Gui
 
     ''' <summary>Raises a control's event as Windows Forms does, e.g. Raise(box, "KeyPress", args).</summary>
     Public Sub Raise(ByVal target As Control, ByVal eventName As String, ByVal args As EventArgs)
-        GetType(Control).GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, New Type() {args.GetType()}, Nothing).Invoke(target, New Object() {args})
+        target.GetType().GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, New Type() {args.GetType()}, Nothing).Invoke(target, New Object() {args})
         Application.DoEvents()
     End Sub
 
@@ -57,21 +62,26 @@ Friend Module Gui
     ''' </summary>
     Public Messages As New List(Of String)
     Private answers As New Queue(Of DialogResult)
+    Private unexpected As New List(Of String)
     Private WithEvents answerer As System.Windows.Forms.Timer
 
     Public Sub Answer(ByVal ParamArray results() As DialogResult)
         Messages.Clear()
         answers = New Queue(Of DialogResult)(results)
-        answerer = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
     End Sub
 
     Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f.GetType().Name = "MessageBoxForm" AndAlso answers.Count > 0 Then
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
-                f.DialogResult = answers.Dequeue()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.DialogResult = DialogResult.None Then
+                Dim text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+                If answers.Count > 0 Then
+                    Messages.Add(text)
+                    f.DialogResult = answers.Dequeue()
+                Else
+                    unexpected.Add(text)
+                    f.DialogResult = DialogResult.Cancel
+                End If
             End If
         Next
-        If answers.Count = 0 Then answerer.Enabled = False
     End Sub
 End Module

@@ -1,0 +1,101 @@
+Public Class CircuitTests
+    <Fact>
+    Public Sub ThePicturesSwitchTheCircuitVariant()
+        Gui.Run(Sub()
+                    Dim f = Forms.Form2
+                    Gui.Click(f.Picture10)
+                    Assert.True(f.Picture11.Visible And Not f.Picture10.Visible)
+                    Gui.Answer(DialogResult.OK)
+                    Gui.Click(f.Picture11)
+                    Assert.Equal("El programa asignara la condicion DESACOPLADO..", Gui.Messages.Single())
+                    Assert.Equal("55", f.Text11.Text)
+                    Assert.True(f.image2.Visible And f.Text21.Visible And f.Picture10.Visible)
+                    f.Picture1.Visible = True
+                    Gui.Click(f.Picture1)
+                    Assert.True(f.Picture6.Visible And Not f.Picture1.Visible And Not f.Picture10.Visible)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BootstrappingComputesCbp2AndExplainsIt()
+        Gui.Run(Sub()
+                    Dim f = Forms.Form2
+                    f.Text12.Text = "20"
+                    f.Text19.Text = "10"
+                    Gui.Click(f.Picture2)
+                    Assert.Equal(15.92, CDbl(Split(f.statu72.Text, vbLf)(1)), 2)
+                    Assert.True(Forms.Form21.Visible)
+                    Assert.StartsWith("Que es Bootstrap?", Forms.Form21.Text22.Text)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheOscilloscopeFollowsTheGenerator()
+        Gui.Run(Sub()
+                    Dim f = Forms.Form2
+                    Gui.Answer(DialogResult.OK)
+                    Dim n = 0
+                    Do While Not f.Picture4.Enabled And n < 40
+                        If f.ActiveControl Is f.Text16 Then f.Text16.Text = "40"
+                        If f.ActiveControl Is f.Text18 Then f.Text18.Text = "15"
+                        Gui.Press(f.ActiveControl, ChrW(13))
+                        n += 1
+                    Loop
+                    Gui.Click(f.Picture4)
+                    Dim o = Forms.Form4
+                    Assert.True(o.Visible)
+                    Assert.Equal(f.Text14.Text, o.TextBox2.Text)
+                    Assert.Equal(" Generador de Señales", o.Label6.Text)
+                    o.TextBox2.Text = "5"
+                    Assert.Equal("4.5  rms", o.Label2.Text)
+                    Assert.Equal("70.4", o.Label10.Text)
+                    Assert.True(o.ogcorabarr.Visible And Not o.Ondagrande.Visible)
+                    o.TextBox2.Text = "0.05"
+                    Assert.True(o.Ondagrande.Visible And Not o.ogcorabarr.Visible)
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheCloneButtonsOpenANewForm2AndTakeTurns()
+        Gui.Run(Sub()
+                    Dim f = Forms.Form2
+                    Gui.Click(f.Image5)
+                    Assert.True(f.Image4.Visible And Not f.Image5.Visible)
+                    Gui.Click(f.Image4)
+                    Assert.True(f.Image5.Visible And Not f.Image4.Visible)
+                    Assert.Equal(3, Forms.MDIForm1.MdiChildren.OfType(Of Form2)().Count(Function(c) c.Visible))
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyBoxIsRefusedInTheLanguage()
+        Gui.Run(Sub()
+                    Dim f = Forms.Form2
+                    f.Text1.Text = ""
+                    Gui.Answer(DialogResult.OK)
+                    Gui.Press(f.Text1, ChrW(13))
+                    Assert.Equal("Debe colocar una cifra...", Gui.Messages.Single())
+                    Gui.Click(f.PictureBox2)
+                    f.Text1.Text = ""
+                    Gui.Answer(DialogResult.OK)
+                    Gui.Press(f.Text1, ChrW(13))
+                    Assert.Equal(" Place a number...", Gui.Messages.Single())
+                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OutOfRangeEntriesTakeTheirDefaults()
+        Gui.Run(Sub()
+                    Dim f = Forms.Form2
+                    f.Text3.Text = "300"
+                    Gui.Raise(f.Text3, "Leave", EventArgs.Empty)
+                    Assert.Equal("25", f.Text3.Text)
+                    f.Text4.Text = "7"
+                    Gui.Raise(f.Text4, "Leave", EventArgs.Empty)
+                    Assert.Equal("2.5", f.Text4.Text)
+                    f.Text1.Text = "3"
+                    Gui.Press(f.Text1, ChrW(27))
+                    Assert.Equal("10", f.Text1.Text)
+                End Sub)
+    End Sub
+End Class
