@@ -52,7 +52,9 @@ Friend Module Gui
         If Not args.Handled AndAlso AscW(args.KeyChar) >= 32 Then box.SelectedText = args.KeyChar
     End Sub
 
+    ''' <summary>Clicks a control as the mouse does, which a disabled control ignores.</summary>
     Public Sub Click(ByVal target As Control)
+        If Not target.Enabled Then Throw New InvalidOperationException(target.Name & " is disabled")
         Raise(target, "Click", EventArgs.Empty)
     End Sub
 
