@@ -34,13 +34,11 @@ Public Class CircuitTests
         Gui.Run(Sub()
                     Dim f = Forms.Form2
                     Gui.Answer(DialogResult.OK)
-                    Dim n = 0
-                    Do While Not f.Picture4.Enabled And n < 40
-                        If f.ActiveControl Is f.Text16 Then f.Text16.Text = "40"
-                        If f.ActiveControl Is f.Text18 Then f.Text18.Text = "15"
-                        Gui.Press(f.ActiveControl, ChrW(13))
-                        n += 1
-                    Loop
+                    Gui.EnterUntil(f, Function() f.Picture4.Enabled,
+                                   Sub()
+                                       If f.ActiveControl Is f.Text16 Then f.Text16.Text = "40"
+                                       If f.ActiveControl Is f.Text18 Then f.Text18.Text = "15"
+                                   End Sub)
                     Gui.Click(f.Picture4)
                     Dim o = Forms.Form4
                     Assert.True(o.Visible)

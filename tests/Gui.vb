@@ -53,6 +53,18 @@ Friend Module Gui
     End Sub
 
     ''' <summary>Clicks a control as the mouse does, which a disabled control ignores.</summary>
+    ''' <summary>
+    ''' Presses Enter in whichever box has the focus, as a user designing from the defaults does,
+    ''' until done says so (40 presses at most); beforeEach may first type into the focused box.
+    ''' </summary>
+    Public Sub EnterUntil(ByVal f As Form2, ByVal done As Func(Of Boolean), Optional ByVal beforeEach As Action = Nothing)
+        For n = 1 To 40
+            If done() Then Exit For
+            If beforeEach IsNot Nothing Then beforeEach()
+            Press(f.ActiveControl, ChrW(13))
+        Next
+    End Sub
+
     Public Sub Click(ByVal target As Control)
         If Not target.Enabled Then Throw New InvalidOperationException(target.Name & " is disabled")
         Raise(target, "Click", EventArgs.Empty)

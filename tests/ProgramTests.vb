@@ -15,11 +15,7 @@ Public Class ProgramTests
     Public Sub EnterThroughTheDefaultsComputesEresAndRes()
         Gui.Run(Sub()
                     Dim f = Forms.Form2
-                    Dim n = 0
-                    Do While f.Text15.Text = "" And n < 10
-                        Gui.Press(f.ActiveControl, ChrW(13))
-                        n += 1
-                    Loop
+                    Gui.EnterUntil(f, Function() f.Text15.Text <> "")
                     Assert.Equal("1.375", f.Voltaje.Text)
                     Assert.Equal("1375", f.Text15.Text)
                 End Sub)

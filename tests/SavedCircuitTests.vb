@@ -10,9 +10,7 @@ Public Class SavedCircuitTests
         Dim archivo = Path.GetTempFileName()
         Gui.Run(Sub()
                     Dim f = Forms.Form2
-                    Do While f.Text15.Text = ""
-                        Gui.Press(f.ActiveControl, ChrW(13))
-                    Loop
+                    Gui.EnterUntil(f, Function() f.Text15.Text <> "")
                     f.NombreArchivo = archivo
                     f.Guardar()
 
