@@ -1858,7 +1858,6 @@ Partial Class Form2
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Show
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "CCT"
-        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.Picture4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Picture6, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Picture3, System.ComponentModel.ISupportInitialize).EndInit()

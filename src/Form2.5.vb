@@ -417,6 +417,7 @@ L0:
 
     End Sub
 	Private Sub Form2_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+		Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
 		Form1.CheckBox2.Checked = True
 		Text1_Enter(Text1, New System.EventArgs())
 
@@ -552,7 +553,7 @@ L0:
 			' The new offset is added to the clone's own Left. For example, if Me.Left is 100 and
 			' l.Left is 50, l.Left becomes 190.
 			l.Left = Me.Left + 40 + l.Left
-			l.Top = Me.Top + 30 + l.Width
+			l.Top = Me.Top + 30 + l.Top
 			If fCastIng = True And portu = False Then
 				Me.Text = "  Common Emitter, Feedback for Current"
 			ElseIf fCastIng = False And portu = False Then 

@@ -52,7 +52,6 @@ Friend Module Gui
         If Not args.Handled AndAlso AscW(args.KeyChar) >= 32 Then box.SelectedText = args.KeyChar
     End Sub
 
-    ''' <summary>Clicks a control as the mouse does, which a disabled control ignores.</summary>
     ''' <summary>
     ''' Presses Enter in whichever box has the focus, as a user designing from the defaults does,
     ''' until done says so (40 presses at most); beforeEach may first type into the focused box.
@@ -65,6 +64,7 @@ Friend Module Gui
         Next
     End Sub
 
+    ''' <summary>Clicks a control as the mouse does, which a disabled control ignores.</summary>
     Public Sub Click(ByVal target As Control)
         If Not target.Enabled Then Throw New InvalidOperationException(target.Name & " is disabled")
         Raise(target, "Click", EventArgs.Empty)
