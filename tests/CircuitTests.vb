@@ -63,10 +63,7 @@ Public Class CircuitTests
                     Assert.True(f.Image5.Visible And Not f.Image4.Visible)
                     Dim clones = Forms.MDIForm1.MdiChildren.OfType(Of Form2)().Where(Function(c) c.Visible).ToList()
                     Assert.Equal(3, clones.Count)
-                    For Each w In clones
-                        Assert.Equal(FormWindowState.Normal, w.WindowState)
-                        Assert.True(w.ClientSize.Width >= 670 And w.ClientSize.Height >= 562, w.ClientSize.ToString())
-                    Next
+                    Gui.AssertNormalAtDesignedSize(clones)
                     Assert.Equal(f.Top + 30 + 20, clones.Last().Top) ' 20 is the Top Form2 is designed with
                 End Sub)
     End Sub

@@ -64,6 +64,14 @@ Friend Module Gui
         Next
     End Sub
 
+    ''' <summary>Checks that each window is set to Normal and no smaller than Form2's designed client size, 670 x 562.</summary>
+    Public Sub AssertNormalAtDesignedSize(ByVal windows As IEnumerable(Of Form2))
+        For Each w In windows
+            Assert.Equal(FormWindowState.Normal, w.WindowState)
+            Assert.True(w.ClientSize.Width >= 670 And w.ClientSize.Height >= 562, w.ClientSize.ToString())
+        Next
+    End Sub
+
     ''' <summary>Clicks a control as the mouse does, which a disabled control ignores.</summary>
     Public Sub Click(ByVal target As Control)
         If Not target.Enabled Then Throw New InvalidOperationException(target.Name & " is disabled")

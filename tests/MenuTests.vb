@@ -9,10 +9,7 @@ Public Class MenuTests
                     Dim nuevo = Forms.MDIForm1.MdiChildren.OfType(Of Form2)().Single(Function(f) f IsNot Forms.Form2)
                     Assert.True(nuevo.Visible)
                     Assert.Equal("  Common Emitter, Feedback for Current", nuevo.Text)
-                    For Each w In Forms.MDIForm1.MdiChildren.OfType(Of Form2)()
-                        Assert.Equal(FormWindowState.Normal, w.WindowState)
-                        Assert.True(w.ClientSize.Width >= 670 And w.ClientSize.Height >= 562, w.ClientSize.ToString())
-                    Next
+                    Gui.AssertNormalAtDesignedSize(Forms.MDIForm1.MdiChildren.OfType(Of Form2)())
                 End Sub)
     End Sub
 
