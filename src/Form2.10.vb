@@ -146,7 +146,7 @@ Partial Public Class Form2
 	Private Sub text19_Leave(eventSender As System.Object, eventArgs As System.EventArgs) Handles Text19.Leave
 		
 		
-		Dim voltajeminimo As Short
+		Dim voltajeminimo As Single
 		Dim Respuesta As String
 		Dim erre As String
 		Dim respuestaerror As Object
@@ -244,7 +244,7 @@ Partial Public Class Form2
 					If fCastIng And Not portu Then
 						status1.Text = "Circuit over, make Bootstrapping or  Osciloscope Test"
 					ElseIf Not fCastIng And Not portu Then 
-						SSPanel1.Text = "Circuito terminado, pruebe de hacer Bootstrapping o Prueba de Osciloscopio"
+						status1.Text = "Circuito terminado, pruebe de hacer Bootstrapping o Prueba de Osciloscopio"
 					ElseIf portu And Not fCastIng
 						status1.Text = "Circuito terminado, tente de fazer Bootstrapping ou Prova do Osciloscópio"
 					End If
@@ -307,11 +307,10 @@ Partial Public Class Form2
 		End If
 		
 		Text19.Text = ""
-		' Assigning to a Short rounds to whole volts. With Text15 = 3 and Text8 = 10: 0.03 becomes
-		' 0, so Ebias shows 0.
+		' Text15 times Text8 taken from mA to A. With Text15 = 50 and Text8 = 10, Ebias shows 0.5.
 		voltajeminimo = CType((Val(Text15.Text) * Val(Text8.Text) / 1000), Single)
 		Text21.Width = 100
-		Text21.Text = "- Ebias =" & CShort(voltajeminimo) & " Volts"
+		Text21.Text = "- Ebias =" & voltajeminimo & " Volts"
 		Text2.Enabled = False
 		Text6.Enabled = False
 		Text7.Enabled = False
@@ -527,7 +526,7 @@ L1:
 					
 					If fCastIng Then
 						STA70.Text = "      Specification circuital...        Esc...predetermined value"
-					ElseIf Not fCastIng Then 
+					ElseIf Not portu Then 
 						STA70.Text = "      Especificación circuital...       Esc...valor predeterminado "
 					ElseIf portu Then
 						
@@ -652,7 +651,7 @@ L1:
 				Else
 					If fCastIng Then
 						STA70.Text = "For inferior Qic to 10 MA places value from 2,5 to 3" & vbLf & "              For Qic superior to 10 mA places the value 3"
-					ElseIf Not fCastIng Then 
+					ElseIf Not portu Then 
 						STA70.Text = "Para Qic inferior a 10 mA coloque cifra de 2,5 a 3  " & vbLf & "          Para Qic superior a 10 mA coloque la cifra 3"
 					ElseIf portu Then
 						STA70.Text = "Para Qic inferior a 10 mA insere cifra de 2,5 a 3  " & vbLf & "          Para Qic superior a 10 mA ibsira a cifra 3"
@@ -664,7 +663,7 @@ L1:
 			Case 27
 				If fCastIng Then
 					STA70.Text = "For inferior Qic to 10 MA places value from 2,5 to 3" & vbLf & "              For Qic superior to 10 mA places the value 3"
-				ElseIf Not fCastIng Then 
+				ElseIf Not portu Then 
 					STA70.Text = "Para Qic inferior a 10 mA coloque cifra de 2,5 a 3  " & vbLf & "          Para Qic superior a 10 mA coloque la cifra 3"
 				ElseIf portu Then
 					STA70.Text = "Para Qic inferior a 10 mA insere cifra de 2,5 a 3  " & vbLf & "          Para Qic superior a 10 mA ibsira a cifra 3"

@@ -69,7 +69,7 @@ Partial Public Class Form2
 		Text4.Tag = 2
 		If fCastIng = True Then
 			SSPanel1.Text = " In the next step you will obtain the minimum voltage of stability that should be present in the Emitter, chord to the ambient temperature of work and the landslide of quiescent current  (delta QIc) elect."
-		ElseIf fCastIng = False Then 
+		ElseIf portu = False Then 
 			SSPanel1.Text = " En el proximo paso obtendra la tensión mínima de estabilidad que debe estar presente en el Emisor, acorde a la temperatura ambiente de trabajo y el corrimiento de corriente de reposo (delta QIc) elegido."
 		ElseIf portu = True And fCastIng = False Then 
 			SSPanel1.Text = " No  próximo passo obtivera a tensão mínima de estabilidade que deve ter no Emissor, acorde á temperatura ambiente de trabalho e o corrimento da corrente de reposo (delta QIc) elegido."
@@ -208,7 +208,7 @@ Partial Public Class Form2
 		Text5.Tag = 1
 		If fCastIng = True Then
 			STA70.Text = "It places value of the Manual of Transistors. " & Chr(10) & "Esc = 100 mA"
-		ElseIf fCastIng = False Then 
+		ElseIf portu = False Then 
 			STA70.Text = " Coloque valor del Manual de Transistores. " & Chr(10) & "Esc = 100 mA"
 		ElseIf portu = True Then 
 			STA70.Text = "Insere o valor do Manual de Transistores. " & Chr(10) & "Esc = 100 mA"
@@ -358,8 +358,7 @@ Partial Public Class Form2
 			SSPanel1.Text = " El programa NÃO aceita valores inferiores a 10 mA"
 		End If
 		
-		' An empty maximum current shows the message and returns focus to Text5, the
-		' collector-emitter voltage field before it.
+		' An empty maximum current shows the message and keeps the focus here, so it can be filled.
 		If Text6.Text = "" Then
 			
 			Dim msj As String
@@ -375,7 +374,7 @@ Partial Public Class Form2
 			End If
 			Titulo1 = "Error"
 			MsgBox(msj, MsgBoxStyle.Exclamation, Titulo1)
-			Text5.Focus()
+			Text6.Focus()
 		End If
 	End Sub
 	
@@ -441,7 +440,7 @@ Partial Public Class Form2
 				Text7.Focus()
 			End If
 		End If
-		If Text6.Text = "" Then
+		If Text6.Text = "" And KeyAscii = LOCALE_IMEASURE Then
 			If fCastIng = True Then
 				msj = " Place a number..."
 				

@@ -44,6 +44,8 @@ Partial Public Class Form2
 					Qic = Qic
 					Ic = Val(Text8.Text)
 					Eopp = Val(Text4.Text)
+					' An empty or zero Text1 takes its default of 10, as Text1_Leave gives it.
+					If Val(Text1.Text) = 0 Then Text1.Text = "10"
 					Rlw = Val(Text1.Text)
 					t = Val(Text3.Text)
 					' Example: t = 40, Eopp = 2 and Rlw = 10 give (20 * 0.002 * 100) / 10 = 0.4.
@@ -91,6 +93,7 @@ Partial Public Class Form2
 				Else 
 					
 					Eopp = Val(Text4.Text)
+					If Val(Text1.Text) = 0 Then Text1.Text = "10"
 					Rlw = Val(Text1.Text)
 					t = Val(Text3.Text)
 					Eres = (((t - 20) * (Eopp / 1000)) * 100) / Rlw
@@ -146,8 +149,9 @@ Partial Public Class Form2
 		Text8.Tag = 0
 		Text15.Visible = True
 		Text18.Visible = True
-		' Nothing clamps Text8 in this handler, so a 0 or empty entry reaches the division as Ic =
-		' 0.
+		' Empty or small entries take the defaults that Enter gives them, so no division is by 0.
+		If Val(Text8.Text) < 0.4 Then Text8.Text = "1"
+		If Val(Text1.Text) = 0 Then Text1.Text = "10"
 		Ic = Val(Text8.Text)
 		Eopp = Val(Text4.Text)
 		Rlw = Val(Text1.Text)

@@ -5,8 +5,9 @@ Partial Public Class Form2
     ''' Builds the report as one string. Its sections depend on the language flag and on which of
     ''' image2 and Text21 are visible. Both hidden means base bias without bypass, only image2
     ''' visible means base bias with bypass, and both visible means emitter bias with bypass.
+    ''' The report is returned to the caller.
     ''' </summary>
-    Private Sub PrintTxt()
+    Private Function PrintTxt() As String
         Dim t1, t2 As String
         ' Asigna texto si fCastIng vale true
         If fCastIng = True Then
@@ -299,6 +300,7 @@ Partial Public Class Form2
             t1 += "	Cuales son las ventajas  y desventajas de utilizar circuitos polarizados por Emisor ..?" & vbCrLf
             t1 += "	Aconsejo continuar con el diseño de Inversor de Fase" & vbCrLf
         End If
-    End Sub
+        Return If(fCastIng = True, t2, t1)
+    End Function
 
 End Class

@@ -67,13 +67,13 @@ Partial Public Class Form2
 
 
     ''' <summary>
-    ''' MouseHover fires only after the pointer rests. It always writes Spanish text and overwrites
-    ''' whatever MouseMove set.
+    ''' MouseHover fires only after the pointer rests. In Spanish it overwrites the text that
+    ''' MouseMove set.
     ''' </summary>
     Private Sub Text16_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Text16.MouseHover
 
         status1.Visible = True
-        status1.Text = "Doble click para Ayuda"
+        If fCastIng = False And portu = False Then status1.Text = "Doble click para Ayuda"
 
     End Sub
 
@@ -164,9 +164,17 @@ Partial Public Class Form2
         Dim FileNameBmp As String = "c:\archivo.bmp"
         Bmp = New System.Drawing.Bitmap(Me.Width, Me.Height)
         Me.DrawToBitmap(Bmp, New Rectangle(0, 0, Me.Width, Me.Height))
-        ' If a path cannot be written, Save throws. The BMP save and the open step then never run.
-        Bmp.Save(FileNameJpeg, System.Drawing.Imaging.ImageFormat.Jpeg)
-        Bmp.Save(FileNameBmp, System.Drawing.Imaging.ImageFormat.Bmp)
+        ' If a path cannot be written, Save throws. The error box is shown and the open step never
+        ' runs.
+        Try
+            Bmp.Save(FileNameJpeg, System.Drawing.Imaging.ImageFormat.Jpeg)
+            Bmp.Save(FileNameBmp, System.Drawing.Imaging.ImageFormat.Bmp)
+        Catch ex As Exception
+            MsgBox("Erro...", vbCritical)
+            Exit Sub
+        Finally
+            Bmp.Dispose()
+        End Try
         ' Opens the BMP with the program associated with .bmp files.
         System.Diagnostics.Process.Start(FileNameBmp)
 
@@ -433,16 +441,15 @@ Partial Public Class Form2
 
     End Sub
 
-    ''' <summary>
-    ''' There is no English branch. In English the status keeps its previous text, and this handler
-    ''' never sets Visible.
-    ''' </summary>
     Private Sub Text16_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Text16.MouseMove
         If fCastIng = False And portu = False Then
             status1.Text = "Valor minimo de Fuente de Alimentación, coloque un poco mas..."
         ElseIf portu = True And fCastIng = False Then
             status1.Text = "Valor mínimo da Fonte de Alimentação, coloque um pouco mais..."
+        ElseIf fCastIng = True And portu = False Then
+            status1.Text = "Minimum value of the Power Supply, put a little more..."
         End If
+        status1.Visible = True
     End Sub
 
     ''' <summary>
@@ -523,8 +530,16 @@ Partial Public Class Form2
             ' If the clipboard holds no image, only the error box is shown and no file is written.
             If .ContainsData(FORMATO_IMAGEN) = True Then
                 ' Save with a path and no format takes the format from the image itself, not from
-                ' the .bmp extension. Any existing file is overwritten.
-                .GetData(FORMATO_IMAGEN).Save("c:\CCT.bmp")
+                ' the .bmp extension. Any existing file is overwritten. A path that cannot be
+                ' written shows the error box.
+                Try
+                    Using imagen As System.Drawing.Image = .GetData(FORMATO_IMAGEN)
+                        imagen.Save("c:\CCT.bmp")
+                    End Using
+                Catch ex As Exception
+                    MsgBox("Erro...", vbCritical)
+                    Exit Sub
+                End Try
                 ' If both flags are True, the file is saved but no message is shown.
                 If fCastIng = False And portu = False Then
                     MsgBox("Ok .. imagen guardada en c:\CCT.bmp", vbInformation)

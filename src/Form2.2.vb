@@ -68,7 +68,7 @@ Partial Public Class Form2
                                     'resistor de rutinte = 25 mV / QIc
                                     If Text21.Visible Then
                                         Form3.Controls("SSCommand1").Text = " Res"
-
+                                        f.Text = " Neste quadro você pode inserir  um valor normalizado de resistência de Emissor (Res). Um quadro referencial  orienta-lo para eleger o valor correto acorde a tolerância elegida do resistor (5%, 10% o 20%). Sim asinar um valor menor  ou maior ao calculado por o programa mudara a corrente de reposo (QIc) e a tensão de estabilidade (ERes) dependerá do valor da tensão de polarização (-Es). Insere valores superiores e tendermos mais estabilidade e não haverá influência sobre a ganância (Vg) pedida em os Parâmetros do Circuito.  Para este desenho consideramos o valor da resistência de Schockley (r'e) por estar Res desacoplada com um capacitor. Para seguir com o desenho: Clica no quadro e, insere o valor normalizado e pulse Enter. Para recordar:" & Chr(10) & "         r'e = 25 mV / Qic" & Chr(10) & "25 mV é a tensão de Schokley e QIc e a corrente de reposo (sem sinal) do transistor."
                                     Else
                                         Form3.Controls("SSCommand1").Text = " Res.."
                                         ' Worked number for the formula at the end of the text:

@@ -50,9 +50,9 @@ Partial Public Class Form2
 	''' later field, so Datos must change the same way.
 	''' </summary>
 	Public Sub Abrir()
-        ' Any error, such as a missing file or fewer lines than are read below, jumps to L0 and
-        ' leaves with no message. Controls filled before the error keep their new text, and
-        ' modificado keeps its previous value.
+        ' Any error, such as a missing file or fewer lines than are read below, jumps to L0, which
+        ' closes the file and sets OperCancelo for the caller, with no message. Controls filled
+        ' before the error keep their new text, and modificado keeps its previous value.
         On Error GoTo L0
         Dim j As Short
         j = FreeFile()
@@ -135,23 +135,21 @@ Partial Public Class Form2
         Label24.Visible = True
         Label24.Text = linea
         statu32.Visible = True
-        ' This test uses Text20 as it is on screen at this moment, because the matching line from
-        ' the file is only read inside the Else branch.
+        ' This test uses Text20 as the file gives it.
+        linea = LineInput(j)
+        Text20.Text = linea
         If Text20.Text = "" Then
             If fCastIng = True Then
                 SSPanel1.Text = "Archive Circuit : Common Emitter"
             Else
                 SSPanel1.Text = "Circuito de Archivo : Emisor Común"
             End If
-            linea = LineInput(j)
             image2.Visible = False
             Text21.Visible = False
         Else
             If fCastIng = True Then SSPanel1.Text = "Archive Circuit : Emmiter polarized" Else SSPanel1.Text = "Circuito de Archivo : Polarizado por Emisor "
-            ' Two lines are read into Text20 and the second overwrites the first, so this branch
+            ' Text20 is written twice, and the second line overwrites the first, so this branch
             ' takes one more line from the file than the other branch.
-            linea = LineInput(j)
-            Text20.Text = linea
             linea = LineInput(j)
             Text20.Text = linea
             image2.Visible = True
@@ -163,27 +161,30 @@ Partial Public Class Form2
         modificado = False
         Exit Sub
 L0:
+        FileClose(j)
+        OperCancelo = True
     End Sub
 
 	''' <summary>
 	''' Datos is built before the file is opened because OpenMode.Output empties an existing file
 	''' when it opens it. Datos already ends in vbCrLf and PrintLine adds another line break, so the
-	''' file ends with an empty line.
+	''' file ends with an empty line. A caller that has built Datos already hands it in as d.
 	''' </summary>
-	Public Sub Guardar()
+	Public Sub Guardar(Optional ByVal d As String = Nothing)
         On Error GoTo L0
         Dim linea As String
         Dim j As Short
         linea = NombreArchivo
         j = FreeFile()
-        Dim d As String
-        d = Datos
+        If d Is Nothing Then d = Datos
         FileOpen(j, linea, OpenMode.Output)
         PrintLine(j, d)
         FileClose(j)
         modificado = False
         Exit Sub
 L0:
+        FileClose(j)
+        MsgBox(Err.Description, MsgBoxStyle.Critical)
     End Sub
 	''' <summary>
 	''' Builds the file body with one value per line, in the order below. A control whose text
@@ -255,10 +256,12 @@ L0:
     ''' modificado is True. Answering No leaves without saving.
     ''' </summary>
     Private Sub Salida()
+        ' Preg puts the defaults back on Yes, so the circuit is read before it asks.
+        Dim d As String = Datos()
         If NombreArchivo = "" Then
             If Preg() Then
                 CDL_GuardarDatos()
-                Guardar()
+                Guardar(d)
             Else
                 Exit Sub
             End If
@@ -266,7 +269,7 @@ L0:
         Else
             If modificado = True Then
                 If Preg() Then
-                    Guardar()
+                    Guardar(d)
                 Else
                     Exit Sub
                 End If
@@ -584,9 +587,7 @@ L0:
 		If fCastIng = True Then
 			Me.Text = "  Common Emitter, Feedback for Current"
         Else
-            ' When fCastIng is False this first test is always true, so the Portuguese title below
-            ' is never chosen here.
-            If fCastIng = False Then
+            If portu = False Then
                 Me.Text = "  Emisor Común Realimentado por Corriente"
             ElseIf portu = True Then 
                 Me.Text = "  Emissor Común Realimentado na Corrente"
@@ -764,13 +765,11 @@ L0:
 		Dim Button As Short = eventArgs.Button \ &H100000
 		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		Boost.Visible = True
-		' When fCastIng is False the ElseIf is always true, so the Spanish-worded line under portu
-		' is never reached.
 		If fCastIng = True Then
 			Boost.Text = "Osciloscope..."
-        ElseIf fCastIng = False Then
-            Boost.Text = "Teste com Osciloscópio"
         ElseIf portu = True Then
+            Boost.Text = "Teste com Osciloscópio"
+        ElseIf fCastIng = False Then
             Boost.Text = "Prueba de Osciloscopio"
 		End If
 	End Sub

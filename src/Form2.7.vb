@@ -461,8 +461,8 @@ Partial Public Class Form2
 
                     H = VB.Val(Text14.Text)
                     ' An empty or zero entry defaults to the r.m.s. value of half the peak-to-peak
-                    ' swing, Eopp / 2 * 0.707.
-                    If H < 0.000001 Then H = (VB.Val(Text13.Text) / 2) * (0.707)
+                    ' swing over the gain, Eopp / 2 * 0.707 / Vg, as Text13 gives it.
+                    If H < 0.000001 Then H = (VB.Val(Text13.Text) / 2) * (0.707) / VB.Val(Text11.Text)
                     Text14.Text = H
                     If fCastIng = True Then
                         STA70.Text = " Sin dato de tensión pico - pico  en la salida. pulse Escape y coloque el valor eficaz de la señal de entrada "

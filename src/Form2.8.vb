@@ -74,7 +74,7 @@ Partial Public Class Form2
 	Private Sub Text15_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text15.Enter
         If fCastIng Then
             SSPanel1.Text = "The normalized value will make change the quiescent current , but NOT the Voltage of Stability (ERes)"
-        ElseIf Not (fCastIng) Then
+        ElseIf Not (portu) Then
             SSPanel1.Text = "El valor nomalizado de resistor harâ cambiar la corriente de reposo, pero NO la Tensión de Estabilidad (ERes)"
         ElseIf portu Then
             SSPanel1.Text = "O valor nomalizado do resistor faz cmudar a corrente de reposo, mais NÃO a Tensão de Estabilidade (ERes)"
@@ -127,7 +127,8 @@ Partial Public Class Form2
                     End If
 
 
-                    If Text15.Text = "" Then
+                    ' The box already shows H, so an empty entry is the 0 that Val gives it.
+                    If H = 0 Then
                         If fCastIng = True Then
                             status = " Place a number..."
                         ElseIf portu = True Then
@@ -157,7 +158,7 @@ Partial Public Class Form2
 
                             If fCastIng = True Then
                                 status = MsgBox("Collector current should not overcome 40% of the maxim...", , "Design approach...")
-                            ElseIf fCastIng = False Then
+                            ElseIf portu = False Then
                                 status = MsgBox("Corriente de colector no debe superar el 40% de la máxima...", , "Criterio de diseño...")
                             ElseIf portu = True Then
                                 status = MsgBox("Corrente de coletor não deve superar o 40% da máxima...", , "Critério do desenho...")
@@ -168,7 +169,7 @@ Partial Public Class Form2
                             Text9.Focus()
                             If fCastIng = True Then
                                 STA70.Text = "      Specification circuital...        Esc...predetermined value"
-                            ElseIf fCastIng = False Then
+                            ElseIf portu = False Then
                                 STA70.Text = "      Especificación circuital...       Esc...valor predeterminado "
                             ElseIf portu = True Then
                                 STA70.Text = "      Especificação do circuito...       Esc...valor predeterminado "
@@ -196,7 +197,7 @@ Partial Public Class Form2
                         Text8.Text = CStr(Icol * 1000)
                         If fCastIng = True Then
                             STA70.Text = "      Specification circuital...        Esc...predetermined value"
-                        ElseIf fCastIng = False Then
+                        ElseIf portu = False Then
                             STA70.Text = "      Especificación circuital...       Esc...valor predeterminado "
                         ElseIf portu = True Then
                             STA70.Text = "      Especificação do circuito...       Esc...valor predeterminado "
@@ -346,8 +347,8 @@ Partial Public Class Form2
 
                             If fCastIng = True Then
                                 Tensión = MsgBox("Voltage Collector-Emitter should not overcome the maxim that specifies the manual...", , "Design approach...")
-                            ElseIf fCastIng = False Then
-                                Tensión = MsgBox("tensão Coletor Emissor no deve superar a máxima  que especifica o manual...troque o transistor ou aumente o valor de Ec max", , "Critério do desenho...")
+                            ElseIf portu = False Then
+                                Tensión = MsgBox("Tensión Colector Emisor no debe superar la máxima que especifica el manual...cambie el transistor o aumente el valor de Ec max", , "Criterio de diseño...")
                             ElseIf portu = True Then
                                 Tensión = MsgBox("tensão Coletor Emissor no deve superar a máxima  que especifica o manual...troque o transistor ou aumente o valor de Ec max", , "Critério do desenho...")
                             End If

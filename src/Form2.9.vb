@@ -176,7 +176,7 @@ Partial Public Class Form2
                 sta4.Visible = False
                 If fCastIng = True Then
                     STA70.Text = "It places a preset of normalized double value, regarding Rb1"
-                ElseIf fCastIng = False Then
+                ElseIf portu = False Then
                     STA70.Text = "Coloque un preset de valor doble normalizado, respecto de Rb1   "
                 ElseIf portu = True Then
                     STA70.Text = "Conecte um preset de valor dobre ao normalizado, respeito de Rb1   "
@@ -221,7 +221,7 @@ Partial Public Class Form2
         If Text10.Text = "" Then
             If fCastIng = True Then
                 A = MsgBox("It should place a value", MsgBoxStyle.OkOnly, "Error of data")
-            ElseIf fCastIng = False Then
+            ElseIf portu = False Then
                 A = MsgBox("Debe colocar una cifra", MsgBoxStyle.OkOnly, "Error de datos")
             ElseIf portu = True Then
                 A = MsgBox("Deve colocar una cifra", MsgBoxStyle.OkOnly, "Erro de dados")
@@ -236,9 +236,9 @@ Partial Public Class Form2
         Else
             X = CSng(Val(Text2.Text) * Val(Text15.Text))
         End If
-        ' This is the product-over-sum parallel combination. Text18 12 and X 1250 give about
-        ' 11.89, which Fix truncates to 11 for display.
-        Rin = Val(Text18.Text) * X / (Val(Text18.Text) + X)
+        ' This is the product-over-sum parallel combination, in K. Text18 12 and X 1250 (1.25 K)
+        ' give about 1.13, which Fix truncates to 1 for display.
+        Rin = Val(Text18.Text) * (X / 1000) / (Val(Text18.Text) + X / 1000)
         statu23.Text = "B x Res=" & CDec(X / 1000) & " K" & Chr(10) & "Rin=" & Fix(Rin) & " K"
 
         ' Without Rb1, no preset, Zin or capacitor values are computed, and C, Cbp1, Cbp2 and RbU
@@ -261,7 +261,7 @@ Partial Public Class Form2
             RbU = (Vre * Rin) / (Rei * 1000 + Val(Text7.Text))
             If fCastIng = True Then
                 statu24.Text = " Preset  Rb1= " & CDec(RbU) & " K  Put normalized value..."
-            ElseIf fCastIng = False Then
+            ElseIf portu = False Then
                 statu24.Text = " Preset  Rb1= " & CDec(RbU) & " K  Coloque valor comercial..."
             ElseIf portu = True Then
                 statu24.Text = " Preset  Rb1= " & CDec(RbU) & " K  Conecte um valor comercial..."
@@ -275,10 +275,11 @@ Partial Public Class Form2
             Else
                 Zin = Rin * RbU / (Rin + RbU)
             End If
-            R1 = (CSng(Text18.Text) / 2 * CSng(Text15.Text) / (CSng(Text18.Text) / 2) + CSng(Text15.Text)) * CSng(Text2.Text)
+            ' Text15 is in ohms, so it is divided by 1000 to stand in parallel with the K values.
+            R1 = (CSng(Text18.Text) / 2 * (CSng(Text15.Text) / 1000) / (CSng(Text18.Text) / 2 + CSng(Text15.Text) / 1000)) * CSng(Text2.Text)
             ZinCbp1 = RbU * R1 / (RbU + R1)
             B = CSng(Text18.Text) / 2 * (RbU / 2) / (CSng(Text18.Text) / 2 + RbU / 2)
-            RbTh = CSng(Text2.Text) * ((CSng(Text15.Text) * B) / (Text15.Text + B))
+            RbTh = CSng(Text2.Text) * ((CSng(Text15.Text) / 1000 * B) / (Text15.Text / 1000 + B))
             ' Zin is held in K. It is multiplied by 1000 to show ohms, while TextBox1 keeps the
             ' truncated K value.
             statu31.Text = " Zin= " & Fix(Zin * 1000) & "  ohms"

@@ -21,7 +21,7 @@ Friend Class Form3
             Me.Width = 1000
             ' Text19 on the calling form is disabled while this window is open.
             Form2.Text19.Enabled = False
-        ElseIf Form2.Picture7.Visible = True And Form2.Picture2.Visible = False Then
+        ElseIf Form2.Picture7.Visible = False And Form2.Picture2.Visible = True Then
             Me.Height = 563
             Me.Width = 350
         End If

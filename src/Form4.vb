@@ -46,6 +46,9 @@ Public Class Form4
         If (Val(Label10.Text) / 2 < Val(Label9.Text) And Val(Label10.Text) / 2 < Val(Label8.Text)) Then
             Ondagrande.Visible = True
             ogcorabarr.Visible = False
+            Ondamasgrande.Visible = False
+            oncortabajo.Visible = False
+            ondcotarriba.Visible = False
         End If
 
     End Sub
@@ -67,9 +70,9 @@ Public Class Form4
         i = Val(TextBox2.Text)
         Label9.Text = Form2.Label23.Text
         Label8.Text = Form2.TextBox2.Text
-        ' Only the 10% term is multiplied by 1.41. For example, i = 10 gives (10 - 1.41) × 2 =
-        ' 17.18 P/P, while the rms line gives 9.
-        Label1.Text = CSng((i - (i * 10 / 100) * 1.41) * 2) & "  P/P"
+        ' The rms value less 10% is taken to peak to peak. For example, i = 10 gives 9 rms and
+        ' 9 × 1.41 × 2 = 25.38 P/P.
+        Label1.Text = CSng((i - (i * 10 / 100)) * 1.41 * 2) & "  P/P"
         Label2.Text = CSng(i - (i * 10 / 100)) & "  rms"
 
     End Sub
@@ -82,7 +85,7 @@ Public Class Form4
             Label1.Text = CSng(Val(TextBox2.Text) * 1.414 * 2) & "  P/P"
             Label2.Text = CSng(Val(TextBox2.Text)) & "  rms"
         ElseIf (H = Form2.Text12.Text) Then
-            Label1.Text = CSng((i - (i * 10 / 100) * 1.414) * 2) & "  P/P"
+            Label1.Text = CSng((i - (i * 10 / 100)) * 1.414 * 2) & "  P/P"
             Label2.Text = CSng(i - (i * 10 / 100)) & "  rms"
         End If
 
@@ -112,7 +115,7 @@ Public Class Form4
             Label1.Text = CSng(Val(TextBox2.Text) * 1.41 * 2) & "  P/P"
             Label2.Text = CSng(Val(TextBox2.Text)) & "  rms"
         ElseIf (H = Form2.Text12.Text) Then
-            Label1.Text = CSng((i - (i * 10 / 100) * 1.41) * 2) & "  P/P"
+            Label1.Text = CSng((i - (i * 10 / 100)) * 1.41 * 2) & "  P/P"
             Label2.Text = CSng(i - (i * 10 / 100)) & "  rms"
         End If
 
@@ -134,7 +137,7 @@ Public Class Form4
             Label1.Text = CSng(Val(TextBox2.Text) * 1.41) * 2 & "  P/P"
             Label2.Text = CSng(Val(TextBox2.Text)) & "  rms"
         ElseIf (H = Form2.Text12.Text) Then
-            Label1.Text = CSng((i - (i * 10 / 100) * 1.41) * 2) & "  P/P"
+            Label1.Text = CSng((i - (i * 10 / 100)) * 1.41 * 2) & "  P/P"
             Label2.Text = CSng(i - (i * 10 / 100)) & "  rms"
         End If
 

@@ -85,6 +85,19 @@ Public Class Form2Tests
         Using picture = System.Drawing.Image.FromFile("c:\CCT.bmp")
             Assert.Equal(680, picture.Width)
         End Using
+
+        ' A path that cannot be written is reported, not thrown.
+        File.Delete("c:\CCT.bmp")
+        Directory.CreateDirectory("c:\CCT.bmp")
+        Try
+            Gui.Run(Sub()
+                        Gui.Answer(DialogResult.OK)
+                        Gui.Click(Forms.Form2.Button2)
+                        Assert.Equal("Erro...", Gui.Messages.Single())
+                    End Sub)
+        Finally
+            Directory.Delete("c:\CCT.bmp")
+        End Try
     End Sub
 
     <Fact>

@@ -31,6 +31,10 @@ Public Class SheetTests
                     Gui.Click(f.PictureBox4)
                     Gui.Raise(f.Text1, "DoubleClick", EventArgs.Empty)
                     Assert.Contains("Delta QIc", Forms.Form3.Text22.Text)
+                    Forms.Form3.Close()
+                    f.Text21.Visible = True
+                    Gui.Raise(f.Text15, "DoubleClick", EventArgs.Empty)
+                    Assert.Contains("tensão de polarização (-Es)", Forms.Form3.Text22.Text)
                     Gui.Click(f.PictureBox2)
                     Gui.Raise(f.Text1, "DoubleClick", EventArgs.Empty)
                     Assert.Contains("Delta QIc", Forms.Form21.Label1.Text)
