@@ -1,3 +1,4 @@
+' Form2's boxes Text17 (RL), Text18 (Rb2) and Text19 (Rb1).
 Imports System.Math
 Imports VB = Microsoft.VisualBasic
 Partial Public Class Form2

@@ -1,3 +1,4 @@
+' Form2's boxes Text11 (Vg), Text12 (fo), Text13 (Eopp) and Text14 (Ein).
 Option Strict Off
 Option Explicit On
 Imports System.Math

@@ -1,3 +1,4 @@
+' Form2's boxes Text14 (Ein), Text15 (Res), Text16 (Es) and Text17 (RL).
 Imports System.Drawing.Printing
 Partial Public Class Form2
 	Inherits System.Windows.Forms.Form

@@ -1,3 +1,5 @@
+' Form2's boxes Text3 (temperature), Text4 (delta Vbe), Text5 (Ec max), Text6 (Ic max), Text7
+' (Vbe, Si/Ge) and Text8 (QIc).
 Option Strict Off
 Option Explicit On
 

@@ -1,3 +1,5 @@
+' Form2's boxes Text19 (Rb1, where the design ends), Text2 (Beta), Text21 (-Es) and Text3
+' (temperature).
 Partial Public Class Form2
 	Inherits System.Windows.Forms.Form
 

@@ -1,3 +1,5 @@
+' Form2's circuit file (open, save, clear), its own events, and the Image and Picture handlers
+' that choose the layout.
 Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic

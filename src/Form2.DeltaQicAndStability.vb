@@ -1,3 +1,5 @@
+' Form2's bootstrap and clone pictures, panels and status labels, and its boxes Text1 (delta
+' QIc), Text10 (S) and Text11 (Vg).
 Partial Public Class Form2
 
     Inherits System.Windows.Forms.Form

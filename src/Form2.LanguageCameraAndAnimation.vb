@@ -1,3 +1,4 @@
+' Form2's language buttons, camera, oscilloscope and link, its hints and the animation timers.
 Imports System.Runtime.InteropServices
 
 Partial Public Class Form2

@@ -1,3 +1,4 @@
+' Form2's boxes Text8 (QIc) and Text9 (RLw), and the Voltaje label.
 Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
