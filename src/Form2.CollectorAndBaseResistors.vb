@@ -39,9 +39,9 @@ Partial Public Class Form2
         modificado = True
         Dim Msg As String
         Dim rP As String
-        ' Only the key that LePuCo maps to LOCALE_IMEASURE commits the entry; other keys pass
+        ' Only Enter commits the entry; other keys pass
         ' through unchecked.
-        If KeyAscii = LOCALE_IMEASURE Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             If Text17.Text = "" Then
                 If fCastIng = True Then
                     Msg = " Place a number..."
@@ -161,7 +161,7 @@ Partial Public Class Form2
         modificado = True
         Dim S4 As Object
         Dim rp As String
-        If KeyAscii = LOCALE_IMEASURE Then
+        If KeyAscii = System.Windows.Forms.Keys.Enter Then
             If Text18.Text = "" Then
                 If fCastIng = True Then
                     S4 = " Place a number..."

@@ -295,8 +295,8 @@ Partial Public Class Form2
         modificado = True
 
         Select Case KeyAscii
-            ' 13 is Enter. It moves on to the next field only when the box is not empty.
-            Case 13
+            ' Enter moves on to the next field only when the box is not empty.
+            Case System.Windows.Forms.Keys.Enter
                 If Text1.Text = "" Then
                     Dim Str As String
                     ' Str is always assigned. fCastIng True gives English; otherwise portu picks
@@ -344,9 +344,9 @@ Partial Public Class Form2
                     End If
                 End If
 
-            ' 27 is Esc. It puts 10 in the box whatever was typed, and the Leave handler keeps it
+            ' Esc puts 10 in the box whatever was typed, and the Leave handler keeps it
             ' because 10 lies in range.
-            Case 27
+            Case System.Windows.Forms.Keys.Escape
                 If Picture11.Visible = False Then
                     Picture10.Visible = True
 
@@ -495,7 +495,7 @@ etiqueta5:
         modificado = True
 
         Select Case KeyAscii
-            Case 13
+            Case System.Windows.Forms.Keys.Enter
                 Text11.Enabled = True
                 Text11.Focus()
 
@@ -508,7 +508,7 @@ etiqueta5:
                 End If
 
 
-            Case 27
+            Case System.Windows.Forms.Keys.Escape
 
                 ' Esc writes 10, the same value the Leave handler uses for out-of-range input.
                 Text10.Text = 10
@@ -622,7 +622,7 @@ etiqueta5:
         modificado = True
 
         Select Case KeyAscii
-            Case 13
+            Case System.Windows.Forms.Keys.Enter
                 status40.Visible = False : ER.Visible = True : statu19.Visible = True : statu18.Visible = True
                 Text17.Enabled = True : Text17.Focus() : STA70.Visible = True
                 If fCastIng = True And portu = False Then
@@ -634,7 +634,7 @@ etiqueta5:
                 End If
 
                 status40.Visible = False
-            Case 27
+            Case System.Windows.Forms.Keys.Escape
                 sta2.Visible = False : status40.Visible = False
 
                 If fCastIng = True And portu = False Then

@@ -92,8 +92,8 @@ Partial Public Class Form2
         modificado = True
 
         Select Case keyascii
-            ' 13 is Enter. Other keys only pass through the filter.
-            Case 13
+            ' Other keys than Enter only pass through the filter.
+            Case System.Windows.Forms.Keys.Enter
                 ' A hidden Text21 selects the stability-voltage path. When Text21 is visible, the
                 ' current comes from Text21 divided by Text15 instead.
                 If Text21.Visible = False Then
@@ -290,7 +290,7 @@ Partial Public Class Form2
         modificado = True
 
         Select Case keyascii
-            Case 13
+            Case System.Windows.Forms.Keys.Enter
                 If Text16.Text = "" Then
                     If fCastIng = True Then
                         Tensión = " Place a number..."
@@ -428,9 +428,9 @@ Partial Public Class Form2
                         End If
                     End If
                 End If
-            ' 27 is Esc, which loads a default supply: 10 V in the Picture10 layout and 25 V
+            ' Esc loads a default supply: 10 V in the Picture10 layout and 25 V
             ' otherwise.
-            Case 27
+            Case System.Windows.Forms.Keys.Escape
                 If Picture11.Visible = False And Picture10.Visible = True Then
 
                     Text16.Text = CStr(10)

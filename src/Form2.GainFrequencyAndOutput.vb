@@ -202,7 +202,7 @@ Partial Public Class Form2
 		KeyAscii = LePuCo(KeyAscii)
 		modificado = True
 		Select Case KeyAscii
-			Case LOCALE_IMEASURE
+			Case System.Windows.Forms.Keys.Enter
                     statu18.Visible = False
                     If fCastIng = True And portu = False Then
                         STA70.Text = "Without fact of peak - peak voltage  in the output it presses Esc and place the effective value (r.m.s.) of the entrance sign. Eopp should not overcome double the voltage ERL"
@@ -213,7 +213,7 @@ Partial Public Class Form2
                     End If
                     Text13.Enabled = True
                     Text13.Focus()
-            Case 27 'Esc
+            Case System.Windows.Forms.Keys.Escape
                     statu18.Visible = False
                     If fCastIng = True Then
                         STA70.Text = "Without fact of peak - peak voltage  in the output it presses Esc and place the effective value (r.m.s.) of the entrance sign. Eopp should not overcome double the voltage ERL"
@@ -320,7 +320,7 @@ Partial Public Class Form2
 		KeyAscii = LePuCo(KeyAscii)
 		modificado = True
 		Select Case KeyAscii
-			Case LOCALE_IMEASURE
+			Case System.Windows.Forms.Keys.Enter
                     Dim Rlac, Refer
                     statu21.Visible = True
                     H = VB.Val(Text13.Text)
@@ -383,7 +383,7 @@ Partial Public Class Form2
                         STA70.Text = " Coloque uma cifra superior á tensão mínima...                                   Esc.., valor predeterminado de 25 volts"
                     End If
 
-			Case 27 ' ESC
+			Case System.Windows.Forms.Keys.Escape
                     If fCastIng = True And portu = False Then
                         STA70.Text = "                                                                               Pulses Enter, or modify  the wanted value, then... ENTER"
                     ElseIf fCastIng = False And portu = False Then
@@ -458,7 +458,7 @@ Partial Public Class Form2
 		KeyAscii = LePuCo(KeyAscii)
 		modificado = True
 		Select Case KeyAscii
-			Case LOCALE_IMEASURE
+			Case System.Windows.Forms.Keys.Enter
 
                     H = VB.Val(Text14.Text)
                     ' An empty or zero entry defaults to the r.m.s. value of half the peak-to-peak

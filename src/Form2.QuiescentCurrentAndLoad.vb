@@ -26,7 +26,7 @@ Partial Public Class Form2
 		KeyAscii = LePuCo(KeyAscii)
 		modificado = True
 		Select Case KeyAscii
-			Case LOCALE_IMEASURE
+			Case System.Windows.Forms.Keys.Enter
 				H = Val(Text8.Text)
 				' Val gives 0 for empty or non-numeric text, so those entries also fall back to 1.
 				' Clamping before Ic is read keeps Ic at 0.4 or more, so Ic / 1000 and 25 / Ic are
@@ -83,7 +83,7 @@ Partial Public Class Form2
 						
 					status40.Visible = False
 				End If 
-			Case 27
+			Case System.Windows.Forms.Keys.Escape
 				If Not Picture11.Visible And Picture10.Visible Then 
 					Label19.Visible = True
 					Text21.Visible = True
@@ -218,7 +218,7 @@ Partial Public Class Form2
 		KeyAscii = LePuCo(KeyAscii)
 		modificado = True
 		Select Case KeyAscii
-			Case LOCALE_IMEASURE
+			Case System.Windows.Forms.Keys.Enter
 				Text10.Enabled = True
 				Text10.Focus()
 				If fCastIng And Not portu Then
@@ -229,7 +229,7 @@ Partial Public Class Form2
 					STA70.Text = "Esc ...valor predeterminado. " & vbLf & "Para circuitos críticos, valores de 1 a 6 "
 				End If
 					
-			Case 27
+			Case System.Windows.Forms.Keys.Escape
 				Text9.Text = "10"
 				Text10.Enabled = True
 				Text10.Focus()

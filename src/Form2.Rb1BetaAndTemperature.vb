@@ -4,7 +4,7 @@ Partial Public Class Form2
 	Inherits System.Windows.Forms.Form
 
 	''' <summary>
-	''' Runs only for the key value LePuCo maps to LOCALE_IMEASURE; any other key passes through
+	''' Runs only for Enter; any other key passes through
 	''' unchanged. Which result is shown depends on which of Picture1, Picture10 and Picture6 are
 	''' visible.
 	''' </summary>
@@ -22,7 +22,7 @@ Partial Public Class Form2
 		eventKeyAscii = LePuCo(eventKeyAscii)
 		modificado = True
 		Select Case eventKeyAscii
-			Case LOCALE_IMEASURE
+			Case System.Windows.Forms.Keys.Enter
 				rlv = Val(Text19.Text) 'practico
 				
 				' Val gives 0 for empty or non-numeric text, so those entries also become 120.
@@ -396,7 +396,7 @@ L1:
 		eventKeyAscii = LePuCo(eventKeyAscii)
 		modificado = True
 		Select Case eventKeyAscii
-			Case LOCALE_IMEASURE
+			Case System.Windows.Forms.Keys.Enter
 				If Text2.Text = "" Then
 					
 					If fCastIng Then
@@ -424,7 +424,7 @@ L1:
 					Text6.Enabled = True
 					Text6.Focus()
 				End If
-			Case 27
+			Case System.Windows.Forms.Keys.Escape
 				If fCastIng And Not portu Then
 					STA70.Text = "It places value of the Manual of Transistor, this it should be superior to the value of calculated Eq." & vbLf & " Esc... predetermined"
 				ElseIf Not fCastIng And Not portu Then 
@@ -491,7 +491,7 @@ L1:
 		eventKeyAscii = LePuCo(eventKeyAscii)
 		modificado = True
 		Select Case eventKeyAscii
-			Case LOCALE_IMEASURE
+			Case System.Windows.Forms.Keys.Enter
 				If Text21.Text = "" Then
 					If fCastIng Then
 						STA70.Text = "It places value of the Manual of Transistor, this it should be superior to the value of calculated Eq." & vbLf & " Esc... predetermined"
@@ -637,7 +637,7 @@ L1:
 		eventKeyAscii = LePuCo(eventKeyAscii)
 		modificado = True
 		Select Case eventKeyAscii
-			Case LOCALE_IMEASURE
+			Case System.Windows.Forms.Keys.Enter
 				If Text3.Text = "" Then
 					If fCastIng Then
 						respuestaerror = " Place a number..."
@@ -662,7 +662,7 @@ L1:
 					Text4.Enabled = True
 					Text4.Focus()
 				End If
-			Case 27
+			Case System.Windows.Forms.Keys.Escape
 				If fCastIng Then
 					STA70.Text = "For inferior Qic to 10 MA places value from 2,5 to 3" & vbLf & "              For Qic superior to 10 mA places the value 3"
 				ElseIf Not portu Then 

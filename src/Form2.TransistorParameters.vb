@@ -87,7 +87,7 @@ Partial Public Class Form2
 		' end of this handler.
 		KeyAscii = LePuCo(KeyAscii)
 		modificado = True
-		If KeyAscii = LOCALE_IMEASURE Then
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then
 			' An empty field keeps focus here; Text8 is enabled and focused only once a number is
 			' present.
 			If Text4.Text = "" Then
@@ -247,7 +247,7 @@ Partial Public Class Form2
 		Dim Titulo1 As String
 		KeyAscii = LePuCo(KeyAscii)
 		modificado = True
-		If KeyAscii = LOCALE_IMEASURE Then
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then
 			' Text16.Enabled is the flag here: when it is on, Enter checks the value and moves to
 			' Text16; values below 1 are replaced by 25.
 			If Text16.Enabled = True Then
@@ -389,7 +389,7 @@ Partial Public Class Form2
 		Dim res As String
 		KeyAscii = LePuCo(KeyAscii)
 		modificado = True
-		If KeyAscii = LOCALE_IMEASURE Then
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then
 			H = Val(Text6.Text)
 			' Values below 10 are replaced by 100, matching the "10 mA minimum" prompt and the
 			' Escape default.
@@ -442,7 +442,7 @@ Partial Public Class Form2
 				Text7.Focus()
 			End If
 		End If
-		If Text6.Text = "" And KeyAscii = LOCALE_IMEASURE Then
+		If Text6.Text = "" And KeyAscii = System.Windows.Forms.Keys.Enter Then
 			If fCastIng = True Then
 				msj = " Place a number..."
 				
@@ -575,7 +575,7 @@ EventExitSub:
 		KeyAscii = LePuCo(KeyAscii)
 		
 		modificado = True
-		If KeyAscii = LOCALE_IMEASURE Then
+		If KeyAscii = System.Windows.Forms.Keys.Enter Then
 			' An empty field shows the error and jumps to the exit so Text18 is not enabled.
 			If Text7.Text = "" Then
 				
