@@ -88,8 +88,6 @@ Partial Public Class Form2
     End Sub
 
     Private Sub Text17_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text17.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         status1.Visible = True
         If fCastIng = True Then
             SSPanel1.Text = "The value of continuous voltage  that is developed on this resistor (ERl), it will be minimum half of the voltage peak - peak  of output (Eopp)."

@@ -39,11 +39,6 @@ Partial Public Class Form2
 
     End Sub
     Private Sub picture7_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles picture7.MouseMove
-        ' MouseButtons values are multiples of &H100000, so integer division gives Left 1, Right 2
-        ' and Middle 4, and sums when several are pressed. Modifier keys start at &H10000, giving
-        ' Shift 1, Control 2 and Alt 4.
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         Boost.Visible = True : status1.Visible = True : Boost.Text = "Boots..."
 
@@ -117,8 +112,6 @@ Partial Public Class Form2
         Form3.Width = 300
     End Sub
     Private Sub sscommand1_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles SSCommand1.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         If fCastIng = True Then
 
@@ -152,8 +145,6 @@ Partial Public Class Form2
 
     End Sub
     Private Sub SSCommand3_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles SSCommand3.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         If fCastIng = True Then
             SSPanel1.Text = " Caution when worker in circuits..."
@@ -177,8 +168,6 @@ Partial Public Class Form2
         End If
     End Sub
     Private Sub statu17_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles statu17.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         sta5.Visible = True
         statu58.Visible = False
         ' While Picture2 is visible, the R'e hint stays hidden even though it was just shown.
@@ -193,8 +182,6 @@ Partial Public Class Form2
 
     End Sub
     Private Sub statu18_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles statu18.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         statu36.Visible = True
         If fCastIng = True Then
             ' Worked example of the parallel value: RL = 10 k and RLw = 10 k give Rlac = 10 x 10 /
@@ -206,8 +193,6 @@ Partial Public Class Form2
 
     End Sub
     Private Sub statu23_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles statu23.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         Label21.Visible = True
         If fCastIng = True Then
             Label21.Text = "Resistance that would find the generator of signs, without Rb1 being"
@@ -423,8 +408,6 @@ etiqueta5:
 
     End Sub
     Private Sub Text1_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text1.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         status1.Visible = True
         If fCastIng = True And portu = False Then
@@ -561,8 +544,6 @@ etiqueta5:
         End If
     End Sub
     Private Sub Text10_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text10.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         status1.Visible = True
         If fCastIng = True Then

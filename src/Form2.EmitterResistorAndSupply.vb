@@ -31,8 +31,6 @@ Partial Public Class Form2
     End Sub
 
 	Private Sub Text14_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text14.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		
 		
 		status1.Visible = True
@@ -229,8 +227,6 @@ Partial Public Class Form2
     End Sub
 
     Private Sub Text15_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text15.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         status1.Visible = True
         SSPanel1.Visible = True

@@ -467,8 +467,6 @@ L0:
 	''' picture handlers.
 	''' </summary>
 	Private Sub Form2_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		SSPanel1.Text = ""
 		statu36.Visible = False
 		sta5.Visible = False
@@ -477,8 +475,6 @@ L0:
 		status1.Visible = False
 	End Sub
 	Private Sub Image1_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Image1.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		Boost.Visible = False
 		statu36.Visible = False
 		sta5.Visible = False
@@ -486,13 +482,9 @@ L0:
 		SSPanel1.Text = ""
 	End Sub
 	Private Sub Label10_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Label10.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		Boost.Visible = False
 	End Sub
 	Private Sub Image2_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles image2.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		If fCastIng = True Then
 			SSPanel1.Text = "  The signal of A.C. is absorbed by this  capacitor, (Bypass) in consequence the voltage gain in  the circuit will depend exclusively on the relationship: Vg = Rlac / r´e" & Chr(10) & "RLac = Rl // RLw and r´e = 25 mV / QIc"
 
@@ -510,8 +502,6 @@ L0:
 
     End Sub
 	Private Sub Image3_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Image3.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		If fCastIng = True Then
 			SSPanel1.Text = " Calculator"
         Else
@@ -520,8 +510,6 @@ L0:
 
 	End Sub
 	Private Sub Image34_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		If fCastIng = True Then
 			SSPanel1.Text = " Click and go Help"
         Else
@@ -530,8 +518,6 @@ L0:
 
 	End Sub
 	Private Sub Image35_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs)
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		If fCastIng = True Then
 			SSPanel1.Text = " Click and Help"
         Else
@@ -598,8 +584,6 @@ L0:
         End If
 	End Sub
 	Private Sub Image5_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Image5.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		If fCastIng = True Then
 			SSPanel1.Text = "Clon Circuit"
         Else
@@ -634,8 +618,6 @@ L0:
 		Text1.Focus()
 	End Sub
 	Private Sub Picture1_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Picture1.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		Boost.Visible = True
 		If fCastIng = True Then
 			Boost.Text = "Bypass"
@@ -649,8 +631,6 @@ L0:
 		Picture11.Visible = True
 	End Sub
 	Private Sub picture10_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Picture10.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		If fCastIng = True Then
 			Boost.Text = "Polarized by Emitter"
         Else
@@ -688,8 +668,6 @@ L0:
 
 	End Sub
 	Private Sub picture11_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Picture11.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		Boost.Visible = True
 		If fCastIng = True Then
 			Boost.Text = "Polarized by Emitter"
@@ -748,8 +726,6 @@ L0:
         objeto.Visible = False
     End Sub
 	Private Sub Picture2_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Picture2.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
 		Boost.Visible = True
 		Boost.Text = "Boots..."
@@ -764,8 +740,6 @@ L0:
 
 	End Sub
 	Private Sub picture4_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Picture4.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		Boost.Visible = True
 		If fCastIng = True Then
 			Boost.Text = "Osciloscope..."
@@ -780,8 +754,6 @@ L0:
 		Text1.Focus()
 	End Sub
 	Private Sub Picture6_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Picture6.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		Boost.Visible = True
 		If fCastIng = True Then
 			Boost.Text = "Bypass"

@@ -117,8 +117,6 @@ Partial Public Class Form2
     End Sub
 
     Private Sub text11_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text11.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 
         status1.Visible = True
         SSPanel1.Visible = True
@@ -262,8 +260,6 @@ Partial Public Class Form2
     End Sub
 
 	Private Sub Text12_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text12.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		status1.Visible = True
         If fCastIng = True Then
             status1.Text = " Smaller frequency of interest"
@@ -424,8 +420,6 @@ Partial Public Class Form2
     End Sub
 
 	Private Sub Text13_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text13.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         status1.Visible = True
         If fCastIng = True Then
             SSPanel1.Text = "Exit voltage  sign in value Peak - Peak, if  not possessing this fact, Esc..."

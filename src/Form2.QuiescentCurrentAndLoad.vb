@@ -162,8 +162,6 @@ Partial Public Class Form2
 		Text15.Text = CStr(Zif)
 	End Sub
 	Private Sub Text8_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text8.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		status1.Visible = True
 		
 		If fCastIng Then
@@ -280,8 +278,6 @@ Partial Public Class Form2
 	End Sub
 	
     Private Sub Text9_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text9.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         status1.Visible = True
 
         If fCastIng Then
@@ -301,8 +297,6 @@ Partial Public Class Form2
     End Sub
 	
 	Private Sub Voltaje_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Voltaje.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		status1.Visible = True
 		
         If fCastIng Then

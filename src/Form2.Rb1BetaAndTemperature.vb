@@ -458,10 +458,6 @@ L1:
 	End Sub
 	
 	Private Sub Text2_MouseMove(eventSender As System.Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text2.MouseMove
-		' Integer division turns the .NET button flags into 1/2/4 codes: Left &H100000 gives 1,
-		' Right 2, Middle 4. Shift, Control and Alt map the same way through &H10000.
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		status1.Visible = True
 		If fCastIng And Not portu Then
 			status1.Text = "Gain of static current, (hFE),.. Ic/Ib. To distinguish regarding Hfe,.. Beta for the sign"
@@ -565,8 +561,6 @@ L1:
 	End Sub
 	
 	Private Sub text21_MouseMove(eventSender As System.Object, eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text21.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		Label19.Visible = True
 	End Sub
 	

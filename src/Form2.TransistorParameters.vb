@@ -31,10 +31,6 @@ Partial Public Class Form2
 	End Sub
 	
 	Private Sub Text3_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text3.MouseMove
-		' Dividing by the flag value turns MouseButtons.Left into 1, and below Keys.Shift into 1,
-		' matching the older numeric button and shift codes.
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		status1.Visible = True
 		If fCastIng = True Then
 			status1.Text = " Ambient temperature"
@@ -173,8 +169,6 @@ Partial Public Class Form2
 	End Sub
 	
 	Private Sub Text4_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text4.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		status1.Visible = True
 		If fCastIng = True Then
 			status1.Text = " Increase of value of direct polarization x grade of temperature, according to current Qic, (2 to 3 mV)"
@@ -299,8 +293,6 @@ Partial Public Class Form2
 	End Sub
 	
 	Private Sub Text5_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text5.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		
 		status1.Visible = True
 		If fCastIng = True And portu = False Then
@@ -499,8 +491,6 @@ EventExitSub:
 	End Sub
 	
 	Private Sub Text6_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text6.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		
 		status1.Visible = True
 		If fCastIng = True And portu = False Then
@@ -643,8 +633,6 @@ EventExitSub:
 	End Sub
 	
 	Private Sub Text7_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Text7.MouseMove
-		Dim Button As Short = eventArgs.Button \ &H100000
-		Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
 		
 		status1.Visible = True
 		STA70.Text = ""
