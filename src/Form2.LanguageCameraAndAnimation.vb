@@ -46,7 +46,7 @@ Partial Public Class Form2
         Dim dmOrientation As Short
         Dim dmPaperSize As Short
         Dim dmPaperLength As Short
-        Dim dmPaperlWidth As Short
+        Dim dmPaperWidth As Short
         Dim dmScale As Short
         Dim dmCopies As Short
         Dim dmDefaultSource As Short
@@ -60,8 +60,8 @@ Partial Public Class Form2
         Dim dmFormName() As Char
         Dim dmUnusedPadding As Short
         Dim dmBitsPerPel As Integer
-        Dim dmPelslWidth As Integer
-        Dim dmPelslHeight As Integer
+        Dim dmPelsWidth As Integer
+        Dim dmPelsHeight As Integer
         Dim dmDisplayFlags As Integer
         Dim dmDisplayFrequency As Integer
     End Structure

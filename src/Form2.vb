@@ -199,13 +199,13 @@ Partial Public Class Form2
     Private Declare Function SetClipboardData Lib "user32" (ByVal wFormat As Integer, ByVal hMem As Integer) As Integer
     Private Declare Function CloseClipboard Lib "user32" () As Integer
     Private Declare Function DeleteDC Lib "gdi32" (ByVal HDC As Integer) As Integer
-    Private Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal nlWidth As Integer, ByVal nlHeight As Integer, ByVal hSrcDC As Integer, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Integer
+    Private Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hSrcDC As Integer, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Integer
     Private Declare Function CreateDC Lib "gdi32" Alias "CreateDCA" (ByVal lpDriverName As String, ByVal lpDeviceName As String, ByVal lpOutput As String, ByRef lpInitData As DEVMODE) As Integer
     ''' <summary>
     ''' The bitmap takes the format of the DC passed in. A fresh memory DC would give a monochrome
     ''' bitmap, so the screen DC belongs here.
     ''' </summary>
-    Private Declare Function CreateCompatibleBitmap Lib "gdi32" (ByVal HDC As Integer, ByVal nlWidth As Integer, ByVal nlHeight As Integer) As Integer
+    Private Declare Function CreateCompatibleBitmap Lib "gdi32" (ByVal HDC As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer) As Integer
     ''' <summary>
     ''' A new memory DC holds a 1 by 1 monochrome bitmap until another bitmap is selected into it.
     ''' </summary>
