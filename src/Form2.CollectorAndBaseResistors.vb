@@ -11,7 +11,7 @@ Partial Public Class Form2
     End Sub
 	
     Private Sub Text17_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text17.Enter
-        CObj(Form21.Controls("SSCommand1")).Visible = True
+        Form21.Controls("SSCommand1").Visible = True
         Text11.Tag = 0
         Text17.Tag = 1
         ' English is chosen whenever fCastIng is True, whatever portu holds; otherwise portu

@@ -649,7 +649,6 @@ L0:
         Else
             Boost.Text = "Polarizado p/Emisor"
         End If
-        Dim M As Object
 
 		image2.Visible = True
 		Text21.Visible = True
@@ -658,9 +657,9 @@ L0:
 		Picture6.Visible = False
 		Picture1.Visible = False
 		If fCastIng = True Then
-			M = MsgBox("The program assigned the condition  BYPASS..", MsgBoxStyle.OkOnly, "ATTENTION !!")
+			MsgBox("The program assigned the condition  BYPASS..", MsgBoxStyle.OkOnly, "ATTENTION !!")
         Else
-            M = MsgBox("El programa asignara la condicion DESACOPLADO..", MsgBoxStyle.OkOnly, "ATENCIÓN !!")
+            MsgBox("El programa asignara la condicion DESACOPLADO..", MsgBoxStyle.OkOnly, "ATENCIÓN !!")
 		End If
 		Text1.Enabled = True
 		Text1.Focus()
@@ -684,8 +683,8 @@ L0:
         ' 0. An empty or zero Text12 or Text19 divides by zero in Double, which gives Infinity
         ' instead of raising an error. For example, with Text12 = 20 and Text19 = 10: 1 / (6.28 *
         ' 20 * 0.1 * 10000 / 2) * 1000000 is about 15.92.
-        Dim cbp As Object = CSng((1 / (6.28 * Val(Text12.Text) * 0.1 * (Val(Text19.Text) * 1000) / 2) * 1000000))
-        statu72.Text = "Cbp2=" & Chr(10) & CStr(CSng(cbp)) & ""
+        Dim cbp As Single = CSng(1 / (6.28 * Val(Text12.Text) * 0.1 * (Val(Text19.Text) * 1000) / 2) * 1000000)
+        statu72.Text = "Cbp2=" & Chr(10) & cbp
         image2.Visible = True
 		Picture7.Visible = True
 		Picture2.Visible = False

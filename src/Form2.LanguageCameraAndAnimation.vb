@@ -575,6 +575,6 @@ Partial Public Class Form2
     Private Sub Label31_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label31.Click
 
         Dim link As String = "http://www.circuit-studio.example"
-        RunShellExecute("open", link, 0, 0, 1)
+        RunShellExecute("open", link, 0, 0, SW_SHOWNORMAL)
     End Sub
 End Class

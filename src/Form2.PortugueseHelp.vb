@@ -4,11 +4,9 @@ Partial Public Class Form2
     Private Sub clu()
         ' Fills the Form3 help window for the input field whose Tag is 1. The English path hands
         ' off to ingles(). Every other path writes Form3's Text22 here.
-        Dim portu_Tmp As Boolean
         ' English is used only when fCastIng is True and portu is False. Every other combination,
         ' including both set, takes the Else path.
-        portu_Tmp = fCastIng And Not portu
-        If portu_Tmp Then
+        If fCastIng And Not portu Then
             'todo en castellano
             Form3.Text = " help"
             ' Controls(name) looks a child up by its Name. If no child has that name, the indexer

@@ -271,21 +271,4 @@ Partial Public Class Form2
         ShellExecute(GetDesktopWindow(), sTopic, sFile, sParams, sDirectory, nShowCmd)
     End Sub
 
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
-#Disable Warning BC42105 ' Value returned by function is never used
 End Class
