@@ -402,7 +402,6 @@ L0:
     ''' </summary>
     Private Sub Form2_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim Cancel As Boolean = eventArgs.Cancel
-        Dim Unloadmode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         Dim mens As Object
         If fCastIng = True And portu = False Then
             mens = "¿Do you wish EXIT of circuit..?"

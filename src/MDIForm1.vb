@@ -64,7 +64,6 @@ Handler:
     ''' </summary>
     Private Sub MDIForm1_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim eventArgs_Cancel As Boolean = eventArgs.Cancel
-        Dim eventArgs_CloseReason As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         Dim Buffer As String
         Dim RetVal As Integer
         Dim Msg As System.Object
