@@ -90,7 +90,7 @@ Partial Public Class Form2
         modificado = True
 
         Select Case keyascii
-            ' Other keys than Enter only pass through the filter.
+            ' Keys other than Enter only pass through the filter.
             Case System.Windows.Forms.Keys.Enter
                 ' A hidden Text21 selects the stability-voltage path. When Text21 is visible, the
                 ' current comes from Text21 divided by Text15 instead.
